@@ -1,0 +1,3 @@
+Public Class EasterEgg
+
+End Class
