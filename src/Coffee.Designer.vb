@@ -537,6 +537,7 @@ Partial Class Coffee
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Coffee"
+        Me.ShowInTaskbar = False
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
         Me.Text = "Morning Coffee"
         Me.TrayMenu.ResumeLayout(False)
