@@ -5,7 +5,12 @@
 Public Class Coffee
 #Region "Creating"
 
+    ' Mono raises Load again each time a ShowInTaskbar change recreates the handle.
+    Private Loaded As Boolean
+
     Private Sub Coffee_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If Loaded Then Exit Sub
+        Loaded = True
         ' RunWith already holds the saved Startup value through its designer binding, and OpenAll
         ' reads My.Settings directly, so this can run before FillPaths.
         If RunWith.CheckState = CheckState.Checked Then
@@ -23,6 +28,8 @@ Public Class Coffee
 
     Private Sub Coffee_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         My.Settings.Save()
+        ' Removes the tray icon while the display is still open.
+        Tray.Dispose()
     End Sub
 
     Private Sub Path1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Path1.TextChanged
@@ -275,8 +282,9 @@ Public Class Coffee
     ''' through Exit.
     ''' </summary>
     Private Sub OkBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkBtn.Click
-        Me.Visible = False
+        ' Hidden after the taskbar change, whose new handle Mono would show again.
         Me.ShowInTaskbar = False
+        Me.Visible = False
         Tray.Visible = True
         My.Settings.Save()
     End Sub

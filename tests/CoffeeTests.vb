@@ -117,4 +117,61 @@ Public Class CoffeeTests
         ShowForm(CheckState.Checked, 1, 2, 3, 4, 5)
         Assert.True(Enumerable.Range(1, 5).All(AddressOf Ran))
     End Sub
+
+    <Fact>
+    Public Sub OkHidesTheWindowAndWritesTheSettings()
+        Dim value = Guid.NewGuid().ToString()
+        ShowForm(CheckState.Unchecked)
+        Window.Path1.Text = value
+        Window.OkBtn.PerformClick()
+        Settings.Reload()
+        Assert.False(Window.Visible)
+        Assert.True(Window.Tray.Visible)
+        Assert.Equal(value, Settings.ProgPath1)
+    End Sub
+
+    <Fact>
+    Public Sub PreferencesShowsTheWindowAgainWithoutStartingTheProgramsTwice()
+        ShowForm(CheckState.Checked, 1)
+        Assert.True(Ran(1))
+        File.Delete(Marker(1))
+        For round = 1 To 2
+            Window.OkBtn.PerformClick()
+            Window.PrefItem.PerformClick()
+            Assert.True(Window.Visible AndAlso Window.ShowInTaskbar AndAlso Not Window.Tray.Visible)
+        Next
+        Assert.False(Ran(1))
+    End Sub
+
+    <Fact>
+    Public Sub AboutOpensAndItsOkClosesIt()
+        ShowForm(CheckState.Unchecked)
+        For round = 1 To 2
+            Window.AboutItem.PerformClick()
+            Dim box = Application.OpenForms.OfType(Of About)().Single()
+            Assert.True(box.Visible)
+            box.AboutOkBtn.PerformClick()
+            Assert.True(box.IsDisposed)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub HereOpensTheEasterEgg()
+        ShowForm(CheckState.Unchecked)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Window.Here, {EventArgs.Empty})
+        Dim egg = Application.OpenForms.OfType(Of EasterEgg)().Single()
+        Assert.True(egg.Visible)
+        egg.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ExitSavesTheSettingsAndClosesTheForm()
+        Dim value = Guid.NewGuid().ToString()
+        ShowForm(CheckState.Unchecked)
+        Window.Path5.Text = value
+        Window.ExitItem.PerformClick()
+        Settings.Reload()
+        Assert.True(Window.IsDisposed)
+        Assert.Equal(value, Settings.ProgPath5)
+    End Sub
 End Class
