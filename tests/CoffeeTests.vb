@@ -87,7 +87,6 @@ Public Class CoffeeTests
         Assert.Equal(Reflection.Assembly.GetEntryAssembly().Location, runEntry())
         Window.RunWith.Checked = False
         Assert.Null(runEntry())
-        WindowsAPI.RemoveStartupItem("BackgroundCycler")
     End Sub
 
     <Fact>
