@@ -113,23 +113,43 @@ Public Class Coffee
     Private Sub Go1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Go1.Click
         ' Launches the saved setting rather than Path1.Text. The two agree because
         ' Path1_TextChanged writes the setting on every edit.
-        Shell(My.Settings.ProgPath1)
+        Try
+            Shell(My.Settings.ProgPath1)
+        Catch ex As Exception
+            MsgBox("Path not set.")
+        End Try
     End Sub
 
     Private Sub Go2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Go2.Click
-        Shell(My.Settings.ProgPath2)
+        Try
+            Shell(My.Settings.ProgPath2)
+        Catch ex As Exception
+            MsgBox("Path not set.")
+        End Try
     End Sub
 
     Private Sub Go3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Go3.Click
-        Shell(My.Settings.ProgPath3)
+        Try
+            Shell(My.Settings.ProgPath3)
+        Catch ex As Exception
+            MsgBox("Path not set.")
+        End Try
     End Sub
 
     Private Sub Go4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Go4.Click
-        Shell(My.Settings.ProgPath4)
+        Try
+            Shell(My.Settings.ProgPath4)
+        Catch ex As Exception
+            MsgBox("Path not set.")
+        End Try
     End Sub
 
     Private Sub Go5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Go5.Click
-        Shell(My.Settings.ProgPath5)
+        Try
+            Shell(My.Settings.ProgPath5)
+        Catch ex As Exception
+            MsgBox("Path not set.")
+        End Try
     End Sub
 
 #End Region

@@ -52,16 +52,36 @@ Public Class CoffeeTests
         Return condition()
     End Function
 
+    ''' <summary>
+    ''' Runs the action while a timer closes each other window that it opens (a message or a file
+    ''' dialog), and returns the first of them.
+    ''' </summary>
+    Private Function Dismissing(ByVal action As Action) As Form
+        Dim seen As Form = Nothing
+        Using closer As New Timer With {.Interval = 100}
+            AddHandler closer.Tick, Sub()
+                                        Dim other = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(form) form IsNot Window)
+                                        If other Is Nothing Then Return
+                                        If seen Is Nothing Then seen = other
+                                        other.Close()
+                                    End Sub
+            closer.Start()
+            action()
+        End Using
+        Return seen
+    End Function
+
     Private Function Ran(ByVal slot As Integer) As Boolean
         Return WaitFor(Function() File.Exists(Marker(slot)))
     End Function
 
     <Fact>
-    Public Sub GoButtonStartsItsSlotsProgram()
+    Public Sub GoButtonStartsItsSlotsProgramOrSaysItsPathIsNotSet()
         ShowForm(CheckState.Unchecked)
         Window.Path2.Text = "/usr/bin/touch " & Marker(2)
         Window.Go2.PerformClick()
         Assert.True(Ran(2))
+        Assert.NotNull(Dismissing(AddressOf Window.Go1.PerformClick))
     End Sub
 
     <Fact>
