@@ -53,7 +53,7 @@ Public Class Coffee
     End Sub
 
     Private Sub Open1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Open1.Click
-        ProgOpen1.ShowDialog()
+        If ProgOpen1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' In VB a String compared with Nothing matches the empty string, so an empty FileName
         ' counts as Nothing here.
         If ProgOpen1.FileName <> Nothing Then
@@ -67,7 +67,7 @@ Public Class Coffee
     End Sub
 
     Private Sub Open2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Open2.Click
-        ProgOpen2.ShowDialog()
+        If ProgOpen2.ShowDialog() <> DialogResult.OK Then Exit Sub
         If ProgOpen2.FileName <> Nothing Then
             Path2.Text = ProgOpen2.FileName
             My.Settings.ProgPath2 = Path2.Text
@@ -78,7 +78,7 @@ Public Class Coffee
     End Sub
 
     Private Sub Open3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Open3.Click
-        ProgOpen3.ShowDialog()
+        If ProgOpen3.ShowDialog() <> DialogResult.OK Then Exit Sub
         If ProgOpen3.FileName <> Nothing Then
             Path3.Text = ProgOpen3.FileName
             My.Settings.ProgPath3 = Path3.Text
@@ -89,7 +89,7 @@ Public Class Coffee
     End Sub
 
     Private Sub Open4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Open4.Click
-        ProgOpen4.ShowDialog()
+        If ProgOpen4.ShowDialog() <> DialogResult.OK Then Exit Sub
         If ProgOpen4.FileName <> Nothing Then
             Path4.Text = ProgOpen4.FileName
             My.Settings.ProgPath4 = Path4.Text
@@ -100,7 +100,7 @@ Public Class Coffee
     End Sub
 
     Private Sub Open5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Open5.Click
-        ProgOpen5.ShowDialog()
+        If ProgOpen5.ShowDialog() <> DialogResult.OK Then Exit Sub
         If ProgOpen5.FileName <> Nothing Then
             Path5.Text = ProgOpen5.FileName
             My.Settings.ProgPath5 = Path5.Text

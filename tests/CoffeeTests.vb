@@ -85,6 +85,16 @@ Public Class CoffeeTests
     End Sub
 
     <Fact>
+    Public Sub CancelledBrowseKeepsTheTypedPath()
+        Dim typed = "/usr/bin/touch " & Marker(1)
+        ShowForm(CheckState.Unchecked)
+        Window.ProgOpen1.FileName = "/usr/bin/touch"
+        Window.Path1.Text = typed
+        Assert.NotNull(Dismissing(AddressOf Window.Open1.PerformClick))
+        Assert.Equal({typed, typed}, {Window.Path1.Text, Settings.ProgPath1})
+    End Sub
+
+    <Fact>
     Public Sub TrayAllStartsEachSetSlotAndPassesOverEmptyOnes()
         ShowForm(CheckState.Unchecked, 1, 3, 5)
         Window.AllProgMenuItem.PerformClick()
