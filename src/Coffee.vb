@@ -169,7 +169,7 @@ Public Class Coffee
         ProgMenu3.Text = My.Settings.Title3
         ProgMenu4.Text = My.Settings.Title4
         ProgMenu5.Text = My.Settings.Title5
-        If Me.MinimizeBox = True Then
+        If Me.WindowState = FormWindowState.Minimized Then
             Me.ShowInTaskbar = False
             Tray.Visible = True
         End If
